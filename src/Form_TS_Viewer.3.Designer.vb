@@ -1,0 +1,56 @@
+Partial Class Form_TS_Viewer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GTrackBar_VOL As gTrackBar.gTrackBar
+    Friend WithEvents pb_Equalizer_on As System.Windows.Forms.PictureBox
+    Friend WithEvents lb_NET_up As System.Windows.Forms.Label
+    Friend WithEvents lb_NET_down As System.Windows.Forms.Label
+    Friend WithEvents PC_NET_up As System.Diagnostics.PerformanceCounter
+    Friend WithEvents PC_NET_down As System.Diagnostics.PerformanceCounter
+    Friend WithEvents PictureBox_Traffic As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents lb_form As System.Windows.Forms.ListBox
+    Friend WithEvents pb_alarm As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer4_stop_mp3 As System.Windows.Forms.Timer
+    Friend WithEvents PictureBox_Server_connect As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_System_L1_front As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_System_L1_back As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_System_L2_back As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_System_L3_back As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_System_L4_back As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_System_L5_back As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_System_L6_back As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_System_L2_front As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_System_L3_front As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_System_L4_front As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_System_L5_front As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_System_L6_front As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_CPU1_Mitte7 As System.Windows.Forms.PictureBox
+    Friend WithEvents lb_System_Hidden_aktuell As System.Windows.Forms.Label
+    Friend WithEvents lb_System_Hidden_schalter As System.Windows.Forms.Label
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents GTrackBar_2 As gTrackBar.gTrackBar
+    Friend WithEvents GTrackBar_4 As gTrackBar.gTrackBar
+    Friend WithEvents pb_starter1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_starter2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_starter3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_starter As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_starter6 As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_starter5 As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_starter4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_starter2 As System.Windows.Forms.PictureBox
+    Friend WithEvents ContextMenuStrip_tsviewer As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip_uhr As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox_stoppuhr As System.Windows.Forms.PictureBox
+    Friend WithEvents lb_stoppuhr As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pb_su_start As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_su_stop As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer6_stoppuhr As System.Windows.Forms.Timer
+End Class
