@@ -52,8 +52,6 @@ Partial Public Class Form_TS_Viewer
 
         TSViewer_Version = "V" & TSViewer_akt_version & TSViewer_Version_Text
 
-        If (suchen_nach_update) Then check_update()
-
         Dim filetext As String
         Dim filename As String = "Release_Notes.txt"
         If (File.Exists(filename)) Then
@@ -145,6 +143,8 @@ Partial Public Class Form_TS_Viewer
 
         ' Runs before the first TS_anzeigen call so the layout sees the loaded values.
         Call Variable_laden()
+
+        If (suchen_nach_update) Then check_update()
 
         Netz_Traffic = 0
 

@@ -439,8 +439,8 @@ Partial Class Form_TS_Viewer
         '
         'PCCPU1_Total
         '
-        Me.PCCPU1_Total.CategoryName = "Prozessor"
-        Me.PCCPU1_Total.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU1_Total.CategoryName = "Processor"
+        Me.PCCPU1_Total.CounterName = "% Processor Time"
         Me.PCCPU1_Total.InstanceName = "_Total"
         '
         'PictureBox_CPU1
@@ -640,50 +640,50 @@ Partial Class Form_TS_Viewer
         '
         'PCCPU1
         '
-        Me.PCCPU1.CategoryName = "Prozessor"
-        Me.PCCPU1.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU1.CategoryName = "Processor"
+        Me.PCCPU1.CounterName = "% Processor Time"
         Me.PCCPU1.InstanceName = "0"
         '
         'PCCPU2
         '
-        Me.PCCPU2.CategoryName = "Prozessor"
-        Me.PCCPU2.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU2.CategoryName = "Processor"
+        Me.PCCPU2.CounterName = "% Processor Time"
         Me.PCCPU2.InstanceName = "1"
         '
         'PCCPU3
         '
-        Me.PCCPU3.CategoryName = "Prozessor"
-        Me.PCCPU3.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU3.CategoryName = "Processor"
+        Me.PCCPU3.CounterName = "% Processor Time"
         Me.PCCPU3.InstanceName = "2"
         '
         'PCCPU4
         '
-        Me.PCCPU4.CategoryName = "Prozessor"
-        Me.PCCPU4.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU4.CategoryName = "Processor"
+        Me.PCCPU4.CounterName = "% Processor Time"
         Me.PCCPU4.InstanceName = "3"
         '
         'PCCPU5
         '
-        Me.PCCPU5.CategoryName = "Prozessor"
-        Me.PCCPU5.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU5.CategoryName = "Processor"
+        Me.PCCPU5.CounterName = "% Processor Time"
         Me.PCCPU5.InstanceName = "4"
         '
         'PCCPU6
         '
-        Me.PCCPU6.CategoryName = "Prozessor"
-        Me.PCCPU6.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU6.CategoryName = "Processor"
+        Me.PCCPU6.CounterName = "% Processor Time"
         Me.PCCPU6.InstanceName = "5"
         '
         'PCCPU7
         '
-        Me.PCCPU7.CategoryName = "Prozessor"
-        Me.PCCPU7.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU7.CategoryName = "Processor"
+        Me.PCCPU7.CounterName = "% Processor Time"
         Me.PCCPU7.InstanceName = "6"
         '
         'PCCPU8
         '
-        Me.PCCPU8.CategoryName = "Prozessor"
-        Me.PCCPU8.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU8.CategoryName = "Processor"
+        Me.PCCPU8.CounterName = "% Processor Time"
         Me.PCCPU8.InstanceName = "7"
         '
         'lb_CPU_L3
@@ -1092,13 +1092,13 @@ Partial Class Form_TS_Viewer
         '
         'PC_NET_up
         '
-        Me.PC_NET_up.CategoryName = "Netzwerkadapter"
-        Me.PC_NET_up.CounterName = "Bytes gesendet/s"
+        Me.PC_NET_up.CategoryName = "Network Interface"
+        Me.PC_NET_up.CounterName = "Bytes Sent/sec"
         '
         'PC_NET_down
         '
-        Me.PC_NET_down.CategoryName = "Netzwerkadapter"
-        Me.PC_NET_down.CounterName = "Empfangene Bytes/s"
+        Me.PC_NET_down.CategoryName = "Network Interface"
+        Me.PC_NET_down.CounterName = "Bytes Received/sec"
         '
         'PictureBox_Traffic
         '
@@ -1787,50 +1787,50 @@ Partial Class Form_TS_Viewer
         '
         'PCCPU9
         '
-        Me.PCCPU9.CategoryName = "Prozessor"
-        Me.PCCPU9.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU9.CategoryName = "Processor"
+        Me.PCCPU9.CounterName = "% Processor Time"
         Me.PCCPU9.InstanceName = "8"
         '
         'PCCPU10
         '
-        Me.PCCPU10.CategoryName = "Prozessor"
-        Me.PCCPU10.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU10.CategoryName = "Processor"
+        Me.PCCPU10.CounterName = "% Processor Time"
         Me.PCCPU10.InstanceName = "9"
         '
         'PCCPU11
         '
-        Me.PCCPU11.CategoryName = "Prozessor"
-        Me.PCCPU11.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU11.CategoryName = "Processor"
+        Me.PCCPU11.CounterName = "% Processor Time"
         Me.PCCPU11.InstanceName = "10"
         '
         'PCCPU12
         '
-        Me.PCCPU12.CategoryName = "Prozessor"
-        Me.PCCPU12.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU12.CategoryName = "Processor"
+        Me.PCCPU12.CounterName = "% Processor Time"
         Me.PCCPU12.InstanceName = "11"
         '
         'PCCPU13
         '
-        Me.PCCPU13.CategoryName = "Prozessor"
-        Me.PCCPU13.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU13.CategoryName = "Processor"
+        Me.PCCPU13.CounterName = "% Processor Time"
         Me.PCCPU13.InstanceName = "12"
         '
         'PCCPU14
         '
-        Me.PCCPU14.CategoryName = "Prozessor"
-        Me.PCCPU14.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU14.CategoryName = "Processor"
+        Me.PCCPU14.CounterName = "% Processor Time"
         Me.PCCPU14.InstanceName = "13"
         '
         'PCCPU15
         '
-        Me.PCCPU15.CategoryName = "Prozessor"
-        Me.PCCPU15.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU15.CategoryName = "Processor"
+        Me.PCCPU15.CounterName = "% Processor Time"
         Me.PCCPU15.InstanceName = "14"
         '
         'PCCPU16
         '
-        Me.PCCPU16.CategoryName = "Prozessor"
-        Me.PCCPU16.CounterName = "Prozessorzeit (%)"
+        Me.PCCPU16.CategoryName = "Processor"
+        Me.PCCPU16.CounterName = "% Processor Time"
         Me.PCCPU16.InstanceName = "15"
         '
         'GTrackBar_6
