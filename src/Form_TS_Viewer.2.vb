@@ -144,8 +144,6 @@ Partial Public Class Form_TS_Viewer
         ' Runs before the first TS_anzeigen call so the layout sees the loaded values.
         Call Variable_laden()
 
-        If (suchen_nach_update) Then check_update()
-
         Netz_Traffic = 0
 
         max_up_tooltip = 0
@@ -155,6 +153,9 @@ Partial Public Class Form_TS_Viewer
         is_alarm = False
 
         Call TS_anzeigen()
+
+        ' Asked only now: the setting is read, and the panels the timer ticks draw into are laid out.
+        If (suchen_nach_update) Then check_update()
 
     End Sub
 
