@@ -5,7 +5,7 @@ set -e
 d="$(cd "$(dirname "$0")" && pwd)/.certs"
 [ -f "$d/server.pfx" ] && exit 0
 mkdir -p "$d" && cd "$d"
-openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=TSViewer WebStub CA" -keyout ca.key -out ca.crt 2>/dev/null
+openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=TSViewer WebStub CA $(date +%s%N)" -keyout ca.key -out ca.crt 2>/dev/null
 openssl req -newkey rsa:2048 -nodes -subj "/CN=www.tsviewer.com" -keyout server.key -out server.csr 2>/dev/null
 echo "subjectAltName=DNS:www.tsviewer.com,DNS:teamspeak-servers.org,DNS:ark-servers.net" > san.ext
 openssl x509 -req -in server.csr -CA ca.crt -CAkey ca.key -CAcreateserial -days 3650 -extfile san.ext -out server.crt 2>/dev/null
