@@ -112,7 +112,7 @@ Public NotInheritable Class Hilfe
     End Function
 
     Public Shared Function IniWert(ByVal sektion As String, ByVal schluessel As String) As String
-        Return New INIDatei With {.Pfad = INI}.WertLesen(sektion, schluessel, Nothing, 1024)
+        Return New INIDatei With {.Pfad = INI}.WertLesen(sektion, schluessel, "", 1024)
     End Function
 
 End Class
