@@ -19,7 +19,6 @@ Namespace Un4seen.Bass
 
     <Flags>
     Public Enum BASSFlag
-        BASS_DEFAULT = 0
         BASS_STREAM_PRESCAN = &H20000
         BASS_STREAM_AUTOFREE = &H40000
     End Enum
