@@ -4,18 +4,19 @@ Imports TSViewer.Tests.Hilfe
 
 Public Class EinstellungenTests
 
+    ' Each panel lies above the next one.
+    Private Shared Sub Untereinander(ParamArray felder As Control())
+        For i As Integer = 1 To felder.Length - 1
+            Assert.True(felder(i - 1).Top < felder(i).Top, felder(i - 1).Name & " über " & felder(i).Name)
+        Next
+    End Sub
+
     <Fact>
     Public Sub Erster_Start_legt_INI_an_und_ordnet_die_Felder_nach_F0_bis_F7()
         UI(Sub()
                Dim f As Form_TS_Viewer = Starten()
                Assert.Equal("8", IniWert("Grundeinstellung", "TS-default"))
-               Assert.True(f.PictureBox_uhr.Top < f.PictureBox_stoppuhr.Top)
-               Assert.True(f.PictureBox_stoppuhr.Top < f.PictureBox_Server.Top)
-               Assert.True(f.PictureBox_Server.Top < f.PictureBox_CPU1.Top)
-               Assert.True(f.PictureBox_CPU1.Top < f.PictureBox_Traffic.Top)
-               Assert.True(f.PictureBox_Traffic.Top < f.PictureBox_Radio.Top)
-               Assert.True(f.PictureBox_Radio.Top < f.PictureBox_starter.Top)
-               Assert.True(f.PictureBox_starter.Top < f.PictureBox_Hardware.Top)
+               Untereinander(f.PictureBox_uhr, f.PictureBox_stoppuhr, f.PictureBox_Server, f.PictureBox_CPU1, f.PictureBox_Traffic, f.PictureBox_Radio, f.PictureBox_starter, f.PictureBox_Hardware)
                Schliessen()
            End Sub)
     End Sub
@@ -29,12 +30,7 @@ Public Class EinstellungenTests
                    "[time]" & vbLf & "Anzeigen=0" & vbLf & "[Radio]" & vbLf & "Volume=70" & vbLf)
                Assert.Equal(70, f.GTrackBar_VOL.Value)
                Assert.False(f.Label_Zeit.Visible)
-               Assert.True(f.PictureBox_Hardware.Top < f.PictureBox_starter.Top)
-               Assert.True(f.PictureBox_starter.Top < f.PictureBox_Radio.Top)
-               Assert.True(f.PictureBox_Radio.Top < f.PictureBox_Traffic.Top)
-               Assert.True(f.PictureBox_Traffic.Top < f.PictureBox_CPU1.Top)
-               Assert.True(f.PictureBox_CPU1.Top < f.PictureBox_Server.Top)
-               Assert.True(f.PictureBox_Server.Top < f.PictureBox_stoppuhr.Top)
+               Untereinander(f.PictureBox_Hardware, f.PictureBox_starter, f.PictureBox_Radio, f.PictureBox_Traffic, f.PictureBox_CPU1, f.PictureBox_Server, f.PictureBox_stoppuhr)
                Schliessen()
            End Sub)
     End Sub
