@@ -361,9 +361,9 @@ Partial Public Class Form_TS_Viewer
                 lb_NET_down.ForeColor = Color.Yellow
             End If
 
-            ' Right-aligns both labels 10 px inside li_pos + breite, whatever their text width.
-            lb_NET_up.Location = New Point(li_pos + breite - lb_NET_up.Width - 10, lb_NET_up.Location.Y)
-            lb_NET_down.Location = New Point(li_pos + breite - lb_NET_down.Width - 10, lb_NET_down.Location.Y)
+            ' Right-aligns both labels 10 px inside the traffic panel's column, whatever their text width.
+            lb_NET_up.Location = New Point(PictureBox_Traffic.Left + breite - lb_NET_up.Width - 10, lb_NET_up.Location.Y)
+            lb_NET_down.Location = New Point(PictureBox_Traffic.Left + breite - lb_NET_down.Width - 10, lb_NET_down.Location.Y)
 
             ToolTip1.SetToolTip(lb_NET_up, "Up: " & Format(counterTotal, "#,###,##0") & " B/s - " & Format((counterTotal / 1024 ^ 2) * 8, "#,###,##0") & " Mbit/s - " & Format((counterTotal / 1024 ^ 2), "##0.00") & " MB/s")
             ToolTip1.SetToolTip(lb_NET_down, "Down: " & Format(counterReceive, "#,###,##0") & " B/s - " & Format((counterReceive / 1024 ^ 2) * 8, "#,###,##0") & " Mbit/s - " & Format((counterReceive / 1024 ^ 2), "##0.00") & " MB/s")

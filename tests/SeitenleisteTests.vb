@@ -107,14 +107,18 @@ Public Class SeitenleisteTests
     <Fact>
     Public Sub Zu_viele_Felder_fuer_den_Bildschirm_ergeben_eine_zweite_Spalte()
         UI(Sub()
-               Dim f As Form_TS_Viewer = Starten()
+               Dim f As Form_TS_Viewer = Starten("[Systeminfo]" & vbLf & "Systeminfo_Netzwerk=lo" & vbLf)
                Assert.Equal(120, f.Width)
-               Variablen.Scr_height = 700
+               Variablen.Scr_height = 800
                Aufruf(f, "TS_anzeigen")
                Assert.Equal(250, f.Width)
                Assert.Equal(0, f.PictureBox_uhr.Left)
+               Assert.Equal(0, f.PictureBox_Traffic.Left)
                Assert.Equal(130, f.PictureBox_Hardware.Left)
                Assert.Equal(Variablen.aktuelle_height_max, f.Height)
+               Aufruf(f, "Timer2_Tick")
+               Assert.True(f.PictureBox_Traffic.Bounds.Contains(f.lb_NET_up.Bounds), f.lb_NET_up.Bounds.ToString)
+               Assert.True(f.PictureBox_Traffic.Bounds.Contains(f.lb_NET_down.Bounds), f.lb_NET_down.Bounds.ToString)
                Schliessen()
            End Sub)
     End Sub
