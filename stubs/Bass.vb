@@ -52,17 +52,14 @@ Namespace Un4seen.Bass
             Public Laenge As Long = -1
             Public BytesProSekunde As Double
             Public Lautstaerke As Single = 1
-            Public Balance As Single
             Public Effekte As New Dictionary(Of Integer, Object)
         End Class
 
         Private Shared ReadOnly Kanaele As New Dictionary(Of Integer, Kanal)
-        Private Shared ReadOnly Einstellungen As New Dictionary(Of BASSConfig, Integer)
         Private Shared naechster_handle As Integer = &H10000
         Private Shared initialisiert As Boolean
 
         Public Shared Function BASS_SetConfig(ByVal option_ As BASSConfig, ByVal newValue As Integer) As Boolean
-            Einstellungen(option_) = newValue
             Return True
         End Function
 
@@ -132,7 +129,6 @@ Namespace Un4seen.Bass
         Public Shared Function BASS_ChannelSetAttribute(ByVal handle As Integer, ByVal attrib As BASSAttribute, ByVal value As Single) As Boolean
             If Not Kanaele.ContainsKey(handle) Then Return False
             If attrib = BASSAttribute.BASS_ATTRIB_VOL Then Kanaele(handle).Lautstaerke = value
-            If attrib = BASSAttribute.BASS_ATTRIB_PAN Then Kanaele(handle).Balance = value
             Return True
         End Function
 

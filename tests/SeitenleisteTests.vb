@@ -153,7 +153,7 @@ Public Class SeitenleisteTests
     Public Sub Tray_Menue_setzt_die_Leiste_zurueck_und_Beenden_speichert_die_Position()
         UI(Sub()
                Dim f As Form_TS_Viewer = Starten()
-               Aufruf(f, "Form_TS_Viewer_MouseDown", Nothing, New MouseEventArgs(MouseButtons.Left, 1, 10, 5, 0))
+               Aufruf(f, "Form_TS_Viewer_MouseDown", Nothing, Links())
                Aufruf(f, "Form_TS_Viewer_MouseMove", Nothing, New MouseEventArgs(MouseButtons.Left, 0, 50, 25, 0))
                Assert.Equal(New Point(140, 120), f.Location)
                Aufruf(f, "AnzeigeResetToolStripMenuItem_Click")
