@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
-# Starts TSViewer with its stand-ins (see README.md): builds it, sets Explorer's Hidden value where
-# Windows would hold it, starts the web stand-in and runs the program from its own folder.
+# Starts TSViewer with its stand-ins (see README.md): builds it, starts the web stand-in and runs
+# the program from its own folder.
 set -e
 cd "$(dirname "$0")"
 top=$(pwd)
@@ -8,10 +8,6 @@ port=${WEBSTUB_PORT:-8123}
 dotnet build src/TSViewer.vbproj -nologo -v q
 dotnet build stubs/WebStub/WebStub.vbproj -nologo -v q -o stubs/WebStub/bin/run
 bash stubs/web-setup.sh
-reg=~/.mono/registry/CurrentUser/software/microsoft/windows/currentversion/explorer/advanced
-mkdir -p $reg
-[ -f $reg/values.xml ] || echo '<values></values>' > $reg/values.xml
-grep -q 'name="Hidden"' $reg/values.xml || sed -i 's|</values>|<value name="Hidden" type="int">2</value></values>|' $reg/values.xml
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
   xvfb=$!

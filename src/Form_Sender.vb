@@ -37,12 +37,14 @@ Public Class Form_Sender
 
     Private Sub pb_exit_MouseHover(sender As Object, e As EventArgs) Handles pb_exit.MouseHover
         Dim objImage As System.Drawing.Bitmap
-        objImage = New System.Drawing.Bitmap(My.Resources.Resources.icon_beenden2)
+        objImage = My.Resources.Resources.icon_beenden2
+        pb_exit.Image.Dispose()
         pb_exit.Image = objImage
     End Sub
     Private Sub pb_exit_MouseLeave(sender As Object, e As EventArgs) Handles pb_exit.MouseLeave
         Dim objImage As System.Drawing.Bitmap
-        objImage = New System.Drawing.Bitmap(My.Resources.Resources.icon_beenden)
+        objImage = My.Resources.Resources.icon_beenden
+        pb_exit.Image.Dispose()
         pb_exit.Image = objImage
     End Sub
 

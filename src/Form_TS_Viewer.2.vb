@@ -68,9 +68,12 @@ Partial Public Class Form_TS_Viewer
 
 
         ' Late-bound COM call through WScript.Shell. RegRead raises an error when the value does
-        ' not exist.
+        ' not exist; status_hidden then keeps 0 and the switch shows OFF.
         Dim wScriptShell As Object = CreateObject("WScript.Shell")
-        status_hidden = wScriptShell.RegRead("HKCU\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced\Hidden")
+        Try
+            status_hidden = wScriptShell.RegRead("HKCU\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced\Hidden")
+        Catch ex As Exception
+        End Try
         wScriptShell = Nothing
 
         Timer1_ts_refresh.Enabled = True
@@ -282,8 +285,10 @@ Partial Public Class Form_TS_Viewer
 
         Label_TS.Text = "TSViewer"
         Label_TS.Location = New Point(2, 6)
-        PictureBox_close.Image = New Bitmap(My.Resources.icon_beenden)
-        PictureBox_einstellungen.Image = New Bitmap(My.Resources.icon_einstellungen)
+        PictureBox_close.Image.Dispose()
+        PictureBox_close.Image = My.Resources.icon_beenden
+        PictureBox_einstellungen.Image.Dispose()
+        PictureBox_einstellungen.Image = My.Resources.icon_einstellungen
         ' Title icons are placed from the right edge, so they follow the form when it widens to
         ' two columns.
         PictureBox_close.Location = New Point(gesamtbreite - 20, 4)
@@ -337,6 +342,7 @@ Partial Public Class Form_TS_Viewer
             pos_uhr_height = aktuelle_height + pos_y
 
             ' uhr_font 0 shows HH:mm at 24 pt. Any other value adds seconds at 18 pt.
+            Dim alte_schrift As Font = Label_Zeit.Font
             If (uhr_font = 0) Then
                 Label_Zeit.Text = Format(Now, "HH:mm")
                 Label_Zeit.Font = New Font("Arial Rounded MT", 24, FontStyle.Bold)
@@ -344,8 +350,10 @@ Partial Public Class Form_TS_Viewer
                 Label_Zeit.Text = Format(Now, "HH:mm:ss")
                 Label_Zeit.Font = New Font("Arial Rounded MT", 18, FontStyle.Bold)
             End If
+            If Label_Zeit.Font IsNot alte_schrift Then alte_schrift.Dispose()
 
-            PictureBox_uhr.BackgroundImage = New Bitmap(My.Resources.W1_120x50_uhr)
+            If PictureBox_uhr.BackgroundImage IsNot Nothing Then PictureBox_uhr.BackgroundImage.Dispose()
+            PictureBox_uhr.BackgroundImage = My.Resources.W1_120x50_uhr
             PictureBox_uhr.Height = 50
             PictureBox_uhr.Width = breite
 
@@ -384,11 +392,14 @@ Partial Public Class Form_TS_Viewer
             End If
 
             PictureBox_stoppuhr.Location = New Point(li_pos, aktuelle_height)
-            PictureBox_stoppuhr.BackgroundImage = New Bitmap(My.Resources.W1_120x70_stoppuhr)
+            If PictureBox_stoppuhr.BackgroundImage IsNot Nothing Then PictureBox_stoppuhr.BackgroundImage.Dispose()
+            PictureBox_stoppuhr.BackgroundImage = My.Resources.W1_120x70_stoppuhr
             PictureBox_stoppuhr.Height = 70
             PictureBox_stoppuhr.Width = breite
 
+            Dim alte_schrift As Font = lb_stoppuhr.Font
             lb_stoppuhr.Font = New Font("Arial Rounded MT", 22, FontStyle.Bold)
+            If lb_stoppuhr.Font IsNot alte_schrift Then alte_schrift.Dispose()
             lb_stoppuhr.Location = New Point(li_pos + (breite - lb_stoppuhr.Width) / 2, aktuelle_height + 6)
 
             ' Start sits 13 px from the left edge and stop 13 px from the right edge, both 27 px
@@ -491,6 +502,7 @@ Partial Public Class Form_TS_Viewer
             PictureBox_Server.Visible = False
             PictureBox_Server_connect.Visible = False
             PictureBox_AMS.Visible = False
+            Label_no_con_ams.Visible = False
 
             Label_no_con1.Visible = False
             Label_no_con2.Visible = False

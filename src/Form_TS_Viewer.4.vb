@@ -38,6 +38,7 @@ Partial Public Class Form_TS_Viewer
                 Dim icon As String = starter_Icon(0).Replace("%Application_Path%", My.Application.Info.DirectoryPath)
                 Dim link As String = starter_Link(0).Replace("%Application_Path%", My.Application.Info.DirectoryPath)
                 pb_starter1.Location = New Point(li_pos + 6, aktuelle_height + 4)
+                If pb_starter1.Image IsNot Nothing Then pb_starter1.Image.Dispose()
                 ' A configured icon file wins. An empty or missing icon path falls back to the
                 ' icon taken from the link target.
                 If File.Exists(icon) Then
@@ -58,6 +59,7 @@ Partial Public Class Form_TS_Viewer
                 ' Centres a 32-px icon: li_pos + breite/2 - 16. Left and right icons sit 6 px from
                 ' the panel edges, so breite 120 gives offsets 6, 44 and 82.
                 pb_starter2.Location = New Point(CInt(li_pos + breite / 2 - 16), aktuelle_height + 4)
+                If pb_starter2.Image IsNot Nothing Then pb_starter2.Image.Dispose()
                 If File.Exists(icon) Then
                     pb_starter2.Image = Image.FromFile(icon)
                 Else
@@ -72,6 +74,7 @@ Partial Public Class Form_TS_Viewer
                 Dim icon As String = starter_Icon(2).Replace("%Application_Path%", My.Application.Info.DirectoryPath)
                 Dim link As String = starter_Link(2).Replace("%Application_Path%", My.Application.Info.DirectoryPath)
                 pb_starter3.Location = New Point(li_pos + breite - 6 - 32, aktuelle_height + 4)
+                If pb_starter3.Image IsNot Nothing Then pb_starter3.Image.Dispose()
                 If File.Exists(icon) Then
                     pb_starter3.Image = Image.FromFile(icon)
                 Else
@@ -100,6 +103,7 @@ Partial Public Class Form_TS_Viewer
                     Dim icon As String = starter_Icon(3).Replace("%Application_Path%", My.Application.Info.DirectoryPath)
                     Dim link As String = starter_Link(3).Replace("%Application_Path%", My.Application.Info.DirectoryPath)
                     pb_starter4.Location = New Point(li_pos + 6, aktuelle_height + 4)
+                    If pb_starter4.Image IsNot Nothing Then pb_starter4.Image.Dispose()
                     If File.Exists(icon) Then
                         pb_starter4.Image = Image.FromFile(icon)
                     Else
@@ -114,6 +118,7 @@ Partial Public Class Form_TS_Viewer
                     Dim icon As String = starter_Icon(4).Replace("%Application_Path%", My.Application.Info.DirectoryPath)
                     Dim link As String = starter_Link(4).Replace("%Application_Path%", My.Application.Info.DirectoryPath)
                     pb_starter5.Location = New Point(CInt(li_pos + breite / 2 - 16), aktuelle_height + 4)
+                    If pb_starter5.Image IsNot Nothing Then pb_starter5.Image.Dispose()
                     If File.Exists(icon) Then
                         pb_starter5.Image = Image.FromFile(icon)
                     Else
@@ -127,6 +132,7 @@ Partial Public Class Form_TS_Viewer
                     Dim icon As String = starter_Icon(5).Replace("%Application_Path%", My.Application.Info.DirectoryPath)
                     Dim link As String = starter_Link(5).Replace("%Application_Path%", My.Application.Info.DirectoryPath)
                     pb_starter6.Location = New Point(li_pos + breite - 6 - 32, aktuelle_height + 4)
+                    If pb_starter6.Image IsNot Nothing Then pb_starter6.Image.Dispose()
                     If File.Exists(icon) Then
                         pb_starter6.Image = Image.FromFile(icon)
                     Else
@@ -162,9 +168,8 @@ Partial Public Class Form_TS_Viewer
     Private Sub anzeigen_hardware()
         If hardware_anzeigen Then
 
-            ' Same column wrap as the starter panel, but the test reserves 55 px while the panel
-            ' itself is 180 px tall.
-            If aktuelle_height + 55 > Scr_height - 50 And spalte = 0 Then
+            ' Same column wrap as the starter panel; the test reserves the panel's 180 px.
+            If aktuelle_height + 180 > Scr_height - 50 And spalte = 0 Then
                 gesamtbreite = breite + 10 + breite
                 spalte = 1
                 li_pos = breite + 10

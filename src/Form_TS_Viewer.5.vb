@@ -232,6 +232,7 @@ Partial Public Class Form_TS_Viewer
 
             Dim theData As Byte() = tsclient.DownloadData(ts_url)
             Dim ms As New System.IO.MemoryStream(theData)
+            Dim bild As Image = Image.FromStream(ms)
 
             Label_no_con1.Visible = False
             Label_no_con2.Visible = False
@@ -239,12 +240,12 @@ Partial Public Class Form_TS_Viewer
 
             ' The height taken from the raw download is only temporary. Each branch below sets it
             ' to the cropped height.
-            PictureBox_Server.Height = Image.FromStream(ms).Height
+            PictureBox_Server.Height = bild.Height
             PictureBox_Server.Width = breite
 
             ' Any ts_zoom other than 0 or 1 uses the enlarged layout.
             If ts_zoom = 0 Then
-                Dim bmp = New Bitmap(Image.FromStream(ms)) 'your original image
+                Dim bmp = New Bitmap(bild) 'your original image
                 ' Bitmap.Clone throws when the rectangle reaches outside the image. A download
                 ' smaller than 120 × 259 therefore ends in the Catch and shows the no-connection
                 ' labels.
@@ -255,11 +256,12 @@ Partial Public Class Form_TS_Viewer
                 gm.DrawImage(cropImage, 0, 0)
                 PictureBox_Server.Height = cropImage.Height
                 PictureBox_Server.Image = bm
+                gm.Dispose() : cropImage.Dispose() : bmp.Dispose()
                 ' The variante tells Image_Vergleich which rectangle to check. Only 1 is treated
                 ' differently, so 2 and 3 check the same region.
                 image_vergleich_variante = 1
             ElseIf ts_zoom = 1 Then
-                Dim bmp = New Bitmap(Image.FromStream(ms)) 'your original image
+                Dim bmp = New Bitmap(bild) 'your original image
                 Dim rect1 = New Rectangle(0, 0, 120, 17)
                 Dim cropImage1 As Bitmap = bmp.Clone(rect1, bmp.PixelFormat)
                 Dim rect2 = New Rectangle(0, 53, 120, 51)
@@ -277,9 +279,10 @@ Partial Public Class Form_TS_Viewer
 
                 PictureBox_Server.Height = cropImage1.Height + cropImage2.Height + cropImage3.Height
                 PictureBox_Server.Image = bm
+                gm.Dispose() : cropImage1.Dispose() : cropImage2.Dispose() : cropImage3.Dispose() : bmp.Dispose()
                 image_vergleich_variante = 3
             Else
-                Dim bmp = New Bitmap(Image.FromStream(ms)) 'your original image
+                Dim bmp = New Bitmap(bild) 'your original image
                 Dim rect1 = New Rectangle(0, 0, 120, 17)
                 Dim cropImage1 As Bitmap = bmp.Clone(rect1, bmp.PixelFormat)
                 Dim rect2 = New Rectangle(0, 53, 120, 51)
@@ -305,9 +308,12 @@ Partial Public Class Form_TS_Viewer
 
                 PictureBox_Server.Height = cropImage1.Height + cropImage2.Height + Image3_groesse.Height
                 PictureBox_Server.Image = bm
+                gm.Dispose() : Image3_vergrößert.Dispose() : Image3_groesse.Dispose()
+                cropImage1.Dispose() : cropImage2.Dispose() : cropImage3.Dispose() : bmp.Dispose()
                 image_vergleich_variante = 2
 
             End If
+            bild.Dispose()
 
             ' While first_start is set, the first successful download only shows the image.
             ' Comparison and sound start with the next successful tick.
@@ -334,12 +340,15 @@ Partial Public Class Form_TS_Viewer
                 End If
 
             End If
+            ' The previous image is released once it has been compared.
+            If PictureBox_vergleich_server.Image IsNot Nothing Then PictureBox_vergleich_server.Image.Dispose()
 
         Catch ex As Exception
             Label_no_con1.Visible = True
             Label_no_con2.Visible = True
             Label_no_con3.Visible = True
         End Try
+        tsclient.Dispose()
 
     End Sub
 
@@ -356,12 +365,13 @@ Partial Public Class Form_TS_Viewer
         Try
             Dim theData As Byte() = tsclient.DownloadData(ams_server_png_adresse1)
             Dim ms As New System.IO.MemoryStream(theData)
+            Dim bild As Image = Image.FromStream(ms)
 
             Label_no_con_ams.Visible = False
-            PictureBox_AMS.Height = Image.FromStream(ms).Height
+            PictureBox_AMS.Height = bild.Height
             PictureBox_AMS.Width = breite
 
-            Dim bmp = New Bitmap(Image.FromStream(ms))
+            Dim bmp = New Bitmap(bild)
 
             Dim rect0 = New Rectangle(5, 6, 110, 18)
             Dim cropImage0 As Bitmap = bmp.Clone(rect0, bmp.PixelFormat)
@@ -404,7 +414,10 @@ Partial Public Class Form_TS_Viewer
             ' drawn at breite - 15.
             grafik.DrawImage(bm2, breite - bm2.Width - 5, 9)
 
+            PictureBox_AMS.Image.Dispose()
             PictureBox_AMS.Image = bild1
+            gm0.Dispose() : gm.Dispose() : gm2.Dispose() : bm0.Dispose() : bm.Dispose() : bm2.Dispose()
+            cropImage0.Dispose() : cropImage.Dispose() : cropImage2.Dispose() : bmp.Dispose() : bild.Dispose()
 
             ' A non-zero length converts to True, so the second server row is drawn only when an
             ' address is set.
@@ -412,7 +425,8 @@ Partial Public Class Form_TS_Viewer
                 Dim theData2 As Byte() = tsclient.DownloadData(ams_server_png_adresse2)
                 Dim ms2 As New System.IO.MemoryStream(theData2)
 
-                Dim bmp2 = New Bitmap(Image.FromStream(ms2))
+                Dim bild2 As Image = Image.FromStream(ms2)
+                Dim bmp2 = New Bitmap(bild2)
                 Dim rect0b = New Rectangle(5, 6, 110, 18)
                 Dim cropImage0b As Bitmap = bmp2.Clone(rect0b, bmp2.PixelFormat)
                 Dim zeile0_neu_xb As Integer = CInt(cropImage0b.Width * 0.8)
@@ -447,8 +461,11 @@ Partial Public Class Form_TS_Viewer
                 grafik.DrawImage(bm2b, breite - bm2b.Width - 5, 29)
 
                 PictureBox_AMS.Image = bild1
+                gm0b.Dispose() : gmb.Dispose() : gm2b.Dispose() : bm0b.Dispose() : bmb.Dispose() : bm2b.Dispose()
+                cropImage0b.Dispose() : cropImageb.Dispose() : cropImage2b.Dispose() : bmp2.Dispose() : bild2.Dispose()
 
             End If
+            grafik.Dispose()
 
             'Original Grösse
 
@@ -465,6 +482,7 @@ Partial Public Class Form_TS_Viewer
             ToolTip1.SetToolTip(Label_no_con_ams, ex.Message)
 
         End Try
+        tsclient.Dispose()
 
     End Sub
 
@@ -480,18 +498,21 @@ Partial Public Class Form_TS_Viewer
             ' only.
             Dim theData As Byte() = tsclient.DownloadData(TSViewer_update_url & info_adresse)
             Dim ms As New System.IO.MemoryStream(theData)
+            Dim bild As Image = Image.FromStream(ms)
 
-            PictureBox_Info.Height = Image.FromStream(ms).Height
+            PictureBox_Info.Height = bild.Height
             PictureBox_Info.Width = breite
 
-            Dim bmp = New Bitmap(Image.FromStream(ms)) 'your original image
+            Dim bmp = New Bitmap(bild) 'your original image
             Dim rect = New Rectangle(0, 0, 120, 80)
             Dim cropImage As Bitmap = bmp.Clone(rect, bmp.PixelFormat)
             Dim bm As New Bitmap(cropImage.Width, cropImage.Height)
             Dim gm As Graphics = Graphics.FromImage(bm)
             gm.DrawImage(cropImage, 0, 0)
             PictureBox_Info.Height = cropImage.Height
+            If PictureBox_Info.Image IsNot Nothing Then PictureBox_Info.Image.Dispose()
             PictureBox_Info.Image = bm
+            gm.Dispose() : cropImage.Dispose() : bmp.Dispose() : bild.Dispose()
 
             ' neu_anzeigen is set only when the result changes between loaded (1) and failed (2).
             ' A repeated success or a repeated failure leaves it alone.
@@ -507,6 +528,7 @@ Partial Public Class Form_TS_Viewer
             info = 2
 
         End Try
+        tsclient.Dispose()
     End Sub
 
     ''' <summary>
@@ -555,6 +577,8 @@ Partial Public Class Form_TS_Viewer
         Catch ex As Exception
             MsgBox("Fehler: Image vergleichen nicht möglich")
             Return (True)
+        Finally
+            bm1.Dispose() : bm2.Dispose()
         End Try
 
     End Function

@@ -260,7 +260,9 @@ Partial Public Class Form_TS_Viewer
 
         'Diagramm
         diagramm_quadrat = New Bitmap(pb_CPU5_back.Width, pb_CPU5_back.Height)
+        Dim altes_diagramm As Image = pb_CPU5_back.BackgroundImage
         pb_CPU5_back.BackgroundImage = diagramm_core(diagramm_quadrat)
+        altes_diagramm.Dispose() : diagramm_quadrat.Dispose()
 
         'MEM
         lb_System_MEM_Gesamt.Text = "MEM Gesamt:    " & system_mem_gesamt.ToString("#0.0") & " GB"

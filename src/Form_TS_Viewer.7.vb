@@ -26,6 +26,8 @@ Partial Public Class Form_TS_Viewer
       If inet_channel <> 0 Then 'no handle open=
 
         change_radio_volume(radio_volume)
+        ' The balance slider works with the equalizer on or off, so it is applied to every stream.
+        change_eq_bal(equalizer_bal)
 
         ' Effects belong to a channel, so every new stream needs the seven EQ effects created
         ' again before any band gain can be set.
@@ -36,9 +38,8 @@ Partial Public Class Form_TS_Viewer
             fxEQ(v) = Bass.BASS_ChannelSetFX(inet_channel, BASSFXType.BASS_FX_DX8_PARAMEQ, Nothing)
           Next
 
-          ' The stored balance and gains are applied again after the effects exist, so the new
-          ' stream sounds like the last settings.
-          change_eq_bal(equalizer_bal)
+          ' The stored gains are applied again after the effects exist, so the new stream sounds
+          ' like the last settings.
           change_eq_7(equalizer_7)
           change_eq_6(equalizer_6)
           change_eq_5(equalizer_5)
@@ -177,9 +178,9 @@ Partial Public Class Form_TS_Viewer
                                 "?port=" &
                                 ts_port &
                                 "&nickname=" &
-                                ts_nickname &
+                                Uri.EscapeDataString(ts_nickname) &
                                 "&password=" &
-                                ts_password)
+                                Uri.EscapeDataString(ts_password))
       System.Diagnostics.Process.Start(joinLink)
     End If
   End Sub
@@ -372,9 +373,14 @@ Partial Public Class Form_TS_Viewer
     Dim ob As Object
     ob = CreateObject("WScript.Shell")
 
-    status_hidden = ob.RegRead("HKCU\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced\Hidden")
+    Try
+      status_hidden = ob.RegRead("HKCU\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced\Hidden")
+    Catch ex As Exception
+      status_hidden = 0
+    End Try
 
-    ' Explorer's Hidden value is toggled between 1 and 2. Any value other than 2 is written as 2.
+    ' Explorer's Hidden value is toggled between 1 and 2. Any value other than 2, or a missing
+    ' one, is written as 2.
     If status_hidden = 2 Then
       status_hidden = 1
       ob.RegWrite("HKCU\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced\Hidden", 1, "REG_DWORD")

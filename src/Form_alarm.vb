@@ -63,10 +63,12 @@ Public Class Form_alarm
     End Sub
 
     Private Sub pb_exit_MouseHover(sender As Object, e As EventArgs) Handles pb_exit.MouseHover
-        pb_exit.Image = New Bitmap(My.Resources.icon_beenden2)
+        pb_exit.Image.Dispose()
+        pb_exit.Image = My.Resources.icon_beenden2
     End Sub
     Private Sub pb_exit_MouseLeave(sender As Object, e As EventArgs) Handles pb_exit.MouseLeave
-        pb_exit.Image = New Bitmap(My.Resources.icon_beenden)
+        pb_exit.Image.Dispose()
+        pb_exit.Image = My.Resources.icon_beenden
     End Sub
     Private Sub Button_abbruch_Click(sender As Object, e As EventArgs) Handles Button_abbruch.Click
         Me.Close()

@@ -52,6 +52,7 @@ Namespace Un4seen.Bass
             Public Laenge As Long = -1
             Public BytesProSekunde As Double
             Public Lautstaerke As Single = 1
+            Public Balance As Single
             Public Effekte As New Dictionary(Of Integer, Object)
         End Class
 
@@ -108,7 +109,7 @@ Namespace Un4seen.Bass
             Dim k As Kanal = Kanaele(handle)
             Dim dauer As String = "Stream"
             If k.Laenge >= 0 Then dauer = BASS_ChannelBytes2Seconds(handle, k.Laenge).ToString("0.00", Globalization.CultureInfo.InvariantCulture) & " s"
-            Console.WriteLine("BASS play " & handle & ": " & k.Quelle & " (" & dauer & ", volume " & CInt(k.Lautstaerke * 100) & ")")
+            Console.WriteLine("BASS play " & handle & ": " & k.Quelle & " (" & dauer & ", volume " & CInt(k.Lautstaerke * 100) & ", pan " & CInt(k.Balance * 100) & ")")
             Return True
         End Function
 
@@ -129,6 +130,7 @@ Namespace Un4seen.Bass
         Public Shared Function BASS_ChannelSetAttribute(ByVal handle As Integer, ByVal attrib As BASSAttribute, ByVal value As Single) As Boolean
             If Not Kanaele.ContainsKey(handle) Then Return False
             If attrib = BASSAttribute.BASS_ATTRIB_VOL Then Kanaele(handle).Lautstaerke = value
+            If attrib = BASSAttribute.BASS_ATTRIB_PAN Then Kanaele(handle).Balance = value
             Return True
         End Function
 

@@ -5,7 +5,6 @@ Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
-Imports Microsoft.Win32
 Imports TSViewer
 
 ''' <summary>
@@ -68,14 +67,12 @@ Public NotInheritable Class Hilfe
 
     ''' <summary>
     ''' Starts the sidebar on the given INI text (Nothing: a fresh folder without INI), as the
-    ''' program's start does; Windows' Hidden value is set where it is missing.
+    ''' program's start does.
     ''' </summary>
     Public Shared Function Starten(Optional ByVal ini_text As String = Nothing) As Form_TS_Viewer
         Schliessen()
         If File.Exists(INI) Then File.Delete(INI)
         If ini_text IsNot Nothing Then File.WriteAllText(INI, ini_text)
-        Const explorer As String = "Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced"
-        If Registry.CurrentUser.CreateSubKey(explorer).GetValue("Hidden") Is Nothing Then Registry.CurrentUser.CreateSubKey(explorer).SetValue("Hidden", 2)
         einstellungen_speichern = 0
         Dim f As Form_TS_Viewer = Global.TSViewer.My.MyProject.Forms.Form_TS_Viewer
         f.Show()

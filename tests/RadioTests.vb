@@ -65,7 +65,15 @@ Public Class RadioTests
                f.GTrackBar_BAL.Value = -40
                Assert.Equal(7, Variablen.equalizer_3)
                Assert.Equal(-40, Variablen.equalizer_bal)
-               Aufruf(f, "pb_Radio_on_Click")
+               Dim ausgabe As New StringWriter
+               Dim vorher As TextWriter = Console.Out
+               Console.SetOut(ausgabe)
+               Try
+                   Aufruf(f, "pb_Radio_on_Click")
+               Finally
+                   Console.SetOut(vorher)
+               End Try
+               Assert.Contains("pan -40)", ausgabe.ToString)
                Aufruf(f, "pb_Equalizer_on_Click")
                Assert.Equal(1, Variablen.equalizer_status)
                Assert.DoesNotContain(0, CType(Wert(f, "fxEQ"), Integer()))

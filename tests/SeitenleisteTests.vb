@@ -137,6 +137,8 @@ Public Class SeitenleisteTests
                Assert.Equal(f.PictureBox_starter.Top + 45, f.PictureBox_Hardware.Top)
                Aufruf(f, "pb_starter1_Click")
                f = Starten(starter & "Starter5_link=" & skript & vbLf)
+               Variablen.Scr_height = 1200
+               Aufruf(f, "TS_anzeigen")
                Assert.True(f.PictureBox_starter2.Visible)
                Assert.True(f.pb_starter5.Visible)
                Assert.Equal(f.PictureBox_starter.Top + 85, f.PictureBox_Hardware.Top)

@@ -15,6 +15,11 @@ Public Class WebTests
                Assert.Equal(80, f.PictureBox_Info.Height)
                Assert.Equal(New Size(120, 50), f.PictureBox_AMS.Image.Size)
                Assert.False(f.Label_no_con_ams.Visible)
+               Dim alte As Image() = {f.PictureBox_Server.Image, f.PictureBox_Info.Image, f.PictureBox_AMS.Image}
+               Aufruf(f, "Timer1_Tick")
+               For Each alt As Image In alte
+                   Assert.Throws(Of ArgumentException)(Function() alt.Width)
+               Next
                For Each stufe As Integer() In {New Integer() {1, 259}, New Integer() {2, 167}, New Integer() {3, 180}}
                    Aufruf(f, "ToolStripMenuItem" & stufe(0) & "_Click")
                    Aufruf(f, "Timer2_Tick")
