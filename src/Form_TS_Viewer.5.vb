@@ -340,7 +340,7 @@ Partial Public Class Form_TS_Viewer
                 End If
 
             End If
-            ' The previous image is released once it has been compared.
+            ' The previous image is released here, after the new one is shown and compared.
             If PictureBox_vergleich_server.Image IsNot Nothing Then PictureBox_vergleich_server.Image.Dispose()
 
         Catch ex As Exception

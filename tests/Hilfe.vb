@@ -100,6 +100,19 @@ Public NotInheritable Class Hilfe
         End Try
     End Function
 
+    ''' <summary>Runs the step and returns what it printed, such as the audio stand-in's lines.</summary>
+    Public Shared Function Gedruckt(ByVal schritt As Action) As String
+        Dim ausgabe As New StringWriter
+        Dim vorher As TextWriter = Console.Out
+        Console.SetOut(ausgabe)
+        Try
+            schritt()
+        Finally
+            Console.SetOut(vorher)
+        End Try
+        Return ausgabe.ToString
+    End Function
+
     Public Shared Function Links() As MouseEventArgs
         Return New MouseEventArgs(MouseButtons.Left, 1, 10, 5, 0)
     End Function

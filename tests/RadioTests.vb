@@ -1,4 +1,3 @@
-Imports System.IO
 Imports TSViewer
 Imports TSViewer.Tests.Hilfe
 
@@ -8,25 +7,18 @@ Public Class RadioTests
     Public Sub Play_spielt_den_Sender_Stop_und_Stumm_wirken()
         UI(Sub()
                Dim f As Form_TS_Viewer = Starten()
-               Dim ausgabe As New StringWriter
-               Dim vorher As TextWriter = Console.Out
-               Console.SetOut(ausgabe)
-               Try
-                   Aufruf(f, "pb_Radio_on_Click")
-                   Assert.Equal(1, Variablen.radio_status)
-                   Assert.Contains("BASS play", ausgabe.ToString)
-                   Assert.Contains(Variablen.radio_senderliste_link(1), ausgabe.ToString)
-                   Aufruf(f, "pb_Radio_Speaker_off_Click")
-                   Assert.Equal(0, Variablen.radio_volume)
-                   Assert.Equal(0, f.GTrackBar_VOL.Value)
-                   Aufruf(f, "pb_Radio_Speaker_off_Click")
-                   Assert.Equal(50, Variablen.radio_volume)
-                   Aufruf(f, "pb_Radio_on_Click")
-                   Assert.Equal(0, Variablen.radio_status)
-                   Assert.Contains("BASS stop", ausgabe.ToString)
-               Finally
-                   Console.SetOut(vorher)
-               End Try
+               Dim ausgabe As String = Gedruckt(Sub() Aufruf(f, "pb_Radio_on_Click"))
+               Assert.Equal(1, Variablen.radio_status)
+               Assert.Contains("BASS play", ausgabe)
+               Assert.Contains(Variablen.radio_senderliste_link(1), ausgabe)
+               Aufruf(f, "pb_Radio_Speaker_off_Click")
+               Assert.Equal(0, Variablen.radio_volume)
+               Assert.Equal(0, f.GTrackBar_VOL.Value)
+               Aufruf(f, "pb_Radio_Speaker_off_Click")
+               Assert.Equal(50, Variablen.radio_volume)
+               ausgabe = Gedruckt(Sub() Aufruf(f, "pb_Radio_on_Click"))
+               Assert.Equal(0, Variablen.radio_status)
+               Assert.Contains("BASS stop", ausgabe)
                Schliessen()
            End Sub)
     End Sub
@@ -65,15 +57,7 @@ Public Class RadioTests
                f.GTrackBar_BAL.Value = -40
                Assert.Equal(7, Variablen.equalizer_3)
                Assert.Equal(-40, Variablen.equalizer_bal)
-               Dim ausgabe As New StringWriter
-               Dim vorher As TextWriter = Console.Out
-               Console.SetOut(ausgabe)
-               Try
-                   Aufruf(f, "pb_Radio_on_Click")
-               Finally
-                   Console.SetOut(vorher)
-               End Try
-               Assert.Contains("pan -40)", ausgabe.ToString)
+               Assert.Contains("pan -40)", Gedruckt(Sub() Aufruf(f, "pb_Radio_on_Click")))
                Aufruf(f, "pb_Equalizer_on_Click")
                Assert.Equal(1, Variablen.equalizer_status)
                Assert.DoesNotContain(0, CType(Wert(f, "fxEQ"), Integer()))
