@@ -4,7 +4,7 @@ Imports System.Diagnostics
 Imports System.Net.Sockets
 Imports un4seen.bass
 Imports OpenHardwareMonitor.Hardware
-Imports gTrackBar_NS
+Imports gTrackBar
 
 
 Partial Public Class Form_TS_Viewer

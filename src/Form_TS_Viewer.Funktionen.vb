@@ -657,7 +657,7 @@ Partial Public Class Form_TS_Viewer
   ''' <summary>
   ''' Each band is stored and applied here directly instead of relying on the slider's change event.
   ''' </summary>
-  Private Sub pb_Equalizer_Clear_Clear_Click(sender As Object, e As EventArgs) Handles pb_Equalizer_Clear.Click
+  Private Sub pb_Equalizer_Clear_Click(sender As Object, e As EventArgs) Handles pb_Equalizer_Clear.Click
 
     GTrackBar_1.Value = 0
     equalizer_1 = GTrackBar_1.Value

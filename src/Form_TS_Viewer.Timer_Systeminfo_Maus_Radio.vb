@@ -458,8 +458,8 @@ Partial Public Class Form_TS_Viewer
         ' over the bars. The bitmap must be at least 29 px high, or SetPixel throws.
         y = 0
         For z = 0 To 7
-            For samuu = 0 To bmp.Width - 1
-                bmp.SetPixel(samuu, y, Color.FromArgb(26, 26, 26))
+            For x = 0 To bmp.Width - 1
+                bmp.SetPixel(x, y, Color.FromArgb(26, 26, 26))
             Next
             y = y + 4
         Next
@@ -559,7 +559,7 @@ Partial Public Class Form_TS_Viewer
         lb_Radiosender.ForeColor = Color.Black
     End Sub
 
-    Private Sub blb_Radiosender_MouseLeave(sender As Object, e As EventArgs) Handles lb_Radiosender.MouseLeave
+    Private Sub lb_Radiosender_MouseLeave(sender As Object, e As EventArgs) Handles lb_Radiosender.MouseLeave
         ' #1A1A1A equals FromArgb(26, 26, 26), the window background used elsewhere.
         lb_Radiosender.BackColor = ColorTranslator.FromHtml("#1A1A1A")
         lb_Radiosender.ForeColor = Color.White
