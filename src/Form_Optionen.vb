@@ -2,8 +2,6 @@ Public Class Form_Optionen
     ' Lade Form
     ' ##########################################################################################################################################
     Private Sub Form_Optionen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim lngStart As Date = Now
-
         FormBorderStyle = FormBorderStyle.FixedSingle
         MaximizeBox = False
         MinimizeBox = False

@@ -36,16 +36,12 @@ Public Class Form_Sender
 
 
     Private Sub pb_exit_MouseHover(sender As Object, e As EventArgs) Handles pb_exit.MouseHover
-        Dim objImage As System.Drawing.Bitmap
-        objImage = My.Resources.Resources.icon_beenden2
         pb_exit.Image.Dispose()
-        pb_exit.Image = objImage
+        pb_exit.Image = My.Resources.Resources.icon_beenden2
     End Sub
     Private Sub pb_exit_MouseLeave(sender As Object, e As EventArgs) Handles pb_exit.MouseLeave
-        Dim objImage As System.Drawing.Bitmap
-        objImage = My.Resources.Resources.icon_beenden
         pb_exit.Image.Dispose()
-        pb_exit.Image = objImage
+        pb_exit.Image = My.Resources.Resources.icon_beenden
     End Sub
 
 

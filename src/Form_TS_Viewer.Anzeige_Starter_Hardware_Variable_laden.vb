@@ -230,7 +230,6 @@ Partial Public Class Form_TS_Viewer
         ' Reads every setting from TS-Viewer-Desktop.ini next to the program. Numbers go through
         ' Val, so text without a leading number reads as 0, and CInt throws for values beyond
         ' Integer range. Most switches treat 0 as off and anything else as on.
-        Dim yy As Integer = 0
         Dim INIPara As New INIDatei
 
         INIPara.Pfad = My.Application.Info.DirectoryPath + "\TS-Viewer-Desktop.ini"

@@ -603,14 +603,14 @@ Partial Public Class Form_TS_Viewer
 
     ' -32767 (&H8001) means the key is down and was pressed since the previous check, so holding
     ' it does not repeat the action.
-    If My.Computer.Keyboard.CtrlKeyDown = True And GetAsyncKeyState(&H70) = -32767 Then
+    If My.Computer.Keyboard.CtrlKeyDown = True And GetAsyncKeyState(Keys.F1) = -32767 Then
       If Timer6_stoppuhr.Enabled = False Then
         'Starten
         watch.Start()
         Timer6_stoppuhr.Enabled = True
       End If
     End If
-    If My.Computer.Keyboard.CtrlKeyDown = True And GetAsyncKeyState(&H71) = -32767 Then
+    If My.Computer.Keyboard.CtrlKeyDown = True And GetAsyncKeyState(Keys.F2) = -32767 Then
       If Timer6_stoppuhr.Enabled = False Then
         watch.Reset()
         lb_stoppuhr.Text = "00:00"

@@ -28,8 +28,6 @@ Partial Public Class Form_TS_Viewer
     Private Sub Form_TS_Viewer_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        Dim RandomClass As New System.Random
-
         BassNet.Registration("registered.user@mail.example", "YOUR_BASS_REGISTRATION_KEY")
         ' Must be set before BASS_Init so that device -1 follows the system's default output
         ' device.

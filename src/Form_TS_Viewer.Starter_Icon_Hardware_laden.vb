@@ -155,10 +155,9 @@ Partial Public Class Form_TS_Viewer
             End With
         Next
         Dim Screens() As Screen = Screen.AllScreens
-        Dim halloTest123 As Integer = Screens.Length
-        ListBox_hardware.Items.Add("Anz BS: " & halloTest123.ToString & " / " & pos_x.ToString & " / " & pos_y.ToString)
+        ListBox_hardware.Items.Add("Anz BS: " & Screens.Length.ToString & " / " & pos_x.ToString & " / " & pos_y.ToString)
         ' Screen indices run from 0, matching the order of Screen.AllScreens.
-        For i As Integer = 0 To halloTest123 - 1
+        For i As Integer = 0 To Screens.Length - 1
             ListBox_hardware.Items.Add(i.ToString & " " & Screens(i).Bounds.Width.ToString & "/" & Screens(i).Bounds.Height.ToString)
         Next
         ListBox_hardware.Items.Add("Scr l/r " & Scr_left.ToString & " / " & Scr_right.ToString)

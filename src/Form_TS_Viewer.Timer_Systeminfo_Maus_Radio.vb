@@ -444,8 +444,7 @@ Partial Public Class Form_TS_Viewer
                 For y = i To x2 - 2
                     For z = 0 To value
                         y2 = bmp.Height - 1 - z
-                        Dim farbe As Color = Color.Gold
-                        bmp.SetPixel(y, y2, farbe)
+                        bmp.SetPixel(y, y2, Color.Gold)
                     Next
                 Next
                 i = i + f_bmpwidth
